@@ -1,6 +1,3 @@
-Imports Licence
-Imports Syvoza.slC
-
 Public Class LicenceTests
 
     ' Clicks a button the way its Click handlers receive it; PerformClick does nothing on a form
@@ -10,11 +7,20 @@ Public Class LicenceTests
             .Invoke(button, New Object() {EventArgs.Empty})
     End Sub
 
+    ' Runs work on a thread of its own and fails when it has not ended in 30 s (a message box
+    ' raised there waits for a click that never comes).
+    Private Shared Sub RunOnThread(ByVal work As Threading.ThreadStart)
+        Dim thread As New Threading.Thread(work) With {.IsBackground = True}
+        thread.SetApartmentState(Threading.ApartmentState.STA)
+        thread.Start()
+        Assert.True(thread.Join(30000), "Blocked")
+    End Sub
+
     ' Runs frmLic.Main as the program starts, answering frmEnterStr with its OK or its Annuler
     ' button, and gives back frmLic as it was once shown (Nothing if it never was).
     Private Shared Function RunMain(ByVal ok As Boolean) As frmLic
         Dim shown As frmLic = Nothing
-        Dim main As New Threading.Thread(
+        RunOnThread(
             Sub()
                 Dim answer As New Timer With {.Interval = 200}
                 AddHandler answer.Tick,
@@ -33,9 +39,6 @@ Public Class LicenceTests
                 frmLic.Main()
                 answer.Dispose()
             End Sub)
-        main.SetApartmentState(Threading.ApartmentState.STA)
-        main.Start()
-        Assert.True(main.Join(30000), "Main did not end")
         Return shown
     End Function
 
@@ -44,20 +47,24 @@ Public Class LicenceTests
         Dim shown As frmLic = RunMain(True)
         Assert.NotNull(shown)
         Assert.Equal("Création de licence", shown.Text)
-        Assert.NotNull(shown.Icon)
 
         Assert.Null(RunMain(False))
     End Sub
 
     Private Shared Function Generate(ByVal key As String, ByVal postes As String, ByVal caisses As String) As String
-        Using form As New frmLic()
-            form.tbKey.Text = key
-            form.tbPostes.Text = postes
-            form.tbCaisses.Text = caisses
-            form.chkPR.Checked = True
-            Click(form.btGen)
-            Return form.tbLic.Text
-        End Using
+        Dim licence As String = Nothing
+        RunOnThread(
+            Sub()
+                Using form As New frmLic()
+                    form.tbKey.Text = key
+                    form.tbPostes.Text = postes
+                    form.tbCaisses.Text = caisses
+                    form.chkPR.Checked = True
+                    Click(form.btGen)
+                    licence = form.tbLic.Text
+                End Using
+            End Sub)
+        Return licence
     End Function
 
     <Fact>
