@@ -18,7 +18,7 @@ Partial Public Class frmMail
     Me.lblStatus.Text = ""
     Try
       'SMTP Send
-      Dim objMessage As MailMessage
+      Dim objMessage As MailMessage = Nothing
       Try
 
         objMessage = New MailMessage
@@ -32,12 +32,14 @@ Partial Public Class frmMail
           .IsBodyHtml = True
           .Body = Me.textMsg.Text
         End With
-        Dim objSmtp As New SmtpClient(Me.textSMTPServer.Text.Trim)
-        objSmtp.Send(objMessage)
+        Using objSmtp As New SmtpClient(Me.textSMTPServer.Text.Trim)
+          objSmtp.Send(objMessage)
+        End Using
         objMessage.Dispose()
         Me.lblStatus.Text = "Message envoyé"
 
       Catch eX As Exception
+        If objMessage IsNot Nothing Then objMessage.Dispose()
         Me.lblStatus.Text = "EXCEPTION " & eX.Message
       End Try
     Finally
